@@ -1,0 +1,22 @@
+Namespace My
+
+    ''' <summary>
+    ''' Das Anwendungsframework: das Hauptfenster ist die Standardinstanz von Form1, die auch die
+    ''' anderen Fenster über "Form1" erreichen.
+    ''' </summary>
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Kundenkartei.Form1
+        End Sub
+    End Class
+End Namespace
