@@ -15,6 +15,12 @@ Public Class KundenTests
         Karte.Speicherbutton.PerformClick()
     End Sub
 
+    Private Function ZweiKunden() As Form1
+        ZweiKunden = Neustart()
+        Speichere(ZweiKunden, "Meier", "Bonn")
+        Speichere(ZweiKunden, "Schulz", "Köln")
+    End Function
+
     Private Function Suche(Karte As Form1, Text As String) As Suchfeld
         Karte.SuchenButton.PerformClick()
         Suche = My.MyProject.Forms.Suchfeld
@@ -53,9 +59,7 @@ Public Class KundenTests
 
     <Fact>
     Public Sub Suche_listet_die_passenden_Kunden_und_leerer_Text_laesst_die_Liste()
-        Dim Karte = Neustart()
-        Speichere(Karte, "Meier", "Bonn")
-        Speichere(Karte, "Schulz", "Köln")
+        Dim Karte = ZweiKunden()
 
         Dim Suchen = Suche(Karte, "Kö")
         Assert.Equal({"Schulz -  - Köln - 1"}, Suchen.ListBox1.Items.Cast(Of String)())
@@ -66,9 +70,7 @@ Public Class KundenTests
 
     <Fact>
     Public Sub Geoeffneter_Kunde_wird_beim_Speichern_ueberschrieben()
-        Dim Karte = Neustart()
-        Speichere(Karte, "Meier", "Bonn")
-        Speichere(Karte, "Schulz", "Köln")
+        Dim Karte = ZweiKunden()
         Karte.Resetbutton.PerformClick()
 
         Dim Suchen = Suche(Karte, "Meier")
@@ -84,9 +86,7 @@ Public Class KundenTests
 
     <Fact>
     Public Sub Geloeschter_Kunde_verschwindet_aus_Liste_und_Suche()
-        Dim Karte = Neustart()
-        Speichere(Karte, "Meier", "Bonn")
-        Speichere(Karte, "Schulz", "Köln")
+        Dim Karte = ZweiKunden()
 
         Dim Suchen = Suche(Karte, "0228")
         Assert.Equal(2, Suchen.ListBox1.Items.Count)
