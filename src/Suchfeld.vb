@@ -20,7 +20,7 @@ Public Class Suchfeld
                 Try
                     tmp = Form1.loadItFunction(ix.ToString)
                     ' Only records marked as customer data are listed.
-                    If tmp.KundenDaten = True AndAlso tmp.KundenDaten = True Then
+                    If tmp.KundenDaten = True Then
                         ' The ElseIf chain adds a record at most once, for the first field that
                         ' matches.
                         If tmp.Name.Contains(Sucheingabefeld.Text) And Not ListBox1.Items.Contains(ix.ToString) Then
